@@ -1,0 +1,55 @@
+Partial Class FormMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tlpMain As TableLayoutPanel
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents lblPath2 As Label
+    Friend WithEvents lst2 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents tsFolder2 As ToolStrip
+    Friend WithEvents lblFolder2 As ToolStripLabel
+    Friend WithEvents cmdSelectFolder2 As ToolStripButton
+    Friend WithEvents ToolStripLabel14 As ToolStripLabel
+    Friend WithEvents lblTotal2 As ToolStripLabel
+    Friend WithEvents cmdDeleteAll2 As ToolStripButton
+    Friend WithEvents ToolStripLabel15 As ToolStripLabel
+    Friend WithEvents lblSelected2 As ToolStripLabel
+    Friend WithEvents cmdDeleteSelected2 As ToolStripButton
+    Friend WithEvents cmdRemove2 As ToolStripButton
+    Friend WithEvents cmdCancelSelect2 As ToolStripButton
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents lblPath1 As Label
+    Friend WithEvents lst1 As Infragistics.Win.UltraWinGrid.UltraGrid
+    Friend WithEvents tsFolder1 As ToolStrip
+    Friend WithEvents lblFolder1 As ToolStripLabel
+    Friend WithEvents cmdSelectFolder1 As ToolStripButton
+    Friend WithEvents ToolStripLabel12 As ToolStripLabel
+    Friend WithEvents lblTotal1 As ToolStripLabel
+    Friend WithEvents cmdDeleteAll1 As ToolStripButton
+    Friend WithEvents ToolStripLabel13 As ToolStripLabel
+    Friend WithEvents lblSelected1 As ToolStripLabel
+    Friend WithEvents cmdDeleteSelected1 As ToolStripButton
+    Friend WithEvents cmdRemove1 As ToolStripButton
+    Friend WithEvents cmdCancelSelect1 As ToolStripButton
+    Friend WithEvents PanelCenter As Panel
+    Friend WithEvents Label1 As Label
+    Friend WithEvents tsCenter As ToolStrip
+    Friend WithEvents ToolStripLabel1 As ToolStripLabel
+    Friend WithEvents cmdAnalyze As ToolStripButton
+    Friend WithEvents lblMode As ToolStripLabel
+    Friend WithEvents menuViewMode As ToolStripDropDownButton
+    Friend WithEvents vmSynchronize As ToolStripMenuItem
+    Friend WithEvents vmCloneFolder1 As ToolStripMenuItem
+    Friend WithEvents vmCloneFolder2 As ToolStripMenuItem
+    Friend WithEvents vmNewFiles As ToolStripMenuItem
+    Friend WithEvents vmNewerFiles As ToolStripMenuItem
+    Friend WithEvents vmOlderFiles As ToolStripMenuItem
+    Friend WithEvents vmLargerFiles As ToolStripMenuItem
+    Friend WithEvents vmSmallerFiles As ToolStripMenuItem
+    Friend WithEvents lblAction As ToolStripLabel
+    Friend WithEvents cmdClone1 As ToolStripButton
+    Friend WithEvents cmdClone2 As ToolStripButton
+    Friend WithEvents cmdSendRight As ToolStripButton
+    Friend WithEvents cmdSynch As ToolStripButton
+    Friend WithEvents cmdSendLeft As ToolStripButton
+    Friend WithEvents cmdSendSelRight As ToolStripButton
+End Class
