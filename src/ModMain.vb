@@ -24,6 +24,9 @@ Module ModMain
             VersionCheck()
         End If
 
+        'License
+        KeyCheckV3()
+
         frmSplash.LblStatus.Text = "Loading..."
         frmSplash.LblStatus.Refresh()
 

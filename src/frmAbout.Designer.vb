@@ -21,11 +21,26 @@ Partial Class frmAbout
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmAbout))
+        Me.hlLSwebsite = New System.Windows.Forms.LinkLabel()
         Me.panelCredits = New System.Windows.Forms.Panel()
         Me.txtCredits = New System.Windows.Forms.Label()
         Me.timerCreditScroll = New System.Windows.Forms.Timer(Me.components)
         Me.panelCredits.SuspendLayout()
         Me.SuspendLayout()
+        '
+        'hlLSwebsite
+        '
+        Me.hlLSwebsite.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.hlLSwebsite.BackColor = System.Drawing.Color.Black
+        Me.hlLSwebsite.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
+        Me.hlLSwebsite.Location = New System.Drawing.Point(340, 390)
+        Me.hlLSwebsite.Margin = New System.Windows.Forms.Padding(0)
+        Me.hlLSwebsite.Name = "hlLSwebsite"
+        Me.hlLSwebsite.Size = New System.Drawing.Size(75, 19)
+        Me.hlLSwebsite.TabIndex = 19
+        Me.hlLSwebsite.TabStop = True
+        Me.hlLSwebsite.Text = "Contoso"
+        Me.hlLSwebsite.VisitedLinkColor = System.Drawing.Color.Blue
         '
         'panelCredits
         '
@@ -59,6 +74,7 @@ Partial Class frmAbout
         Me.BackColor = System.Drawing.Color.White
         Me.BackgroundImage = CType(resources.GetObject("$this.BackgroundImage"), System.Drawing.Image)
         Me.ClientSize = New System.Drawing.Size(895, 417)
+        Me.Controls.Add(Me.hlLSwebsite)
         Me.Controls.Add(Me.panelCredits)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -76,5 +92,6 @@ Partial Class frmAbout
     Friend WithEvents panelCredits As System.Windows.Forms.Panel
     Friend WithEvents timerCreditScroll As System.Windows.Forms.Timer
     Friend WithEvents txtCredits As System.Windows.Forms.Label
+    Friend WithEvents hlLSwebsite As System.Windows.Forms.LinkLabel
 
 End Class

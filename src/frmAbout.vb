@@ -36,6 +36,10 @@ Public Class frmAbout
 
     End Sub
 
+    Private Sub hlLSwebsite_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles hlLSwebsite.LinkClicked
+        System.Diagnostics.Process.Start("http://www.contoso.example")
+    End Sub
+
     Private Sub timerCreditScroll_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timerCreditScroll.Tick
         ' With the designer sizes, Top runs from 204 down to -301, then is reset to 204 and
         ' decremented, so one pass takes about 505 ticks of 39 ms, roughly 20 seconds.
