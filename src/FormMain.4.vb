@@ -514,7 +514,7 @@ JustOut:
 	''' the only UI shown.
 	''' </summary>
 	Private Sub DeleteFileWithEmptyFolderRemove(ByVal FP As String)
-		My.Computer.FileSystem.DeleteFile(FP, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+		My.Computer.FileSystem.DeleteFile(FP, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently, FileIO.UICancelOption.ThrowException)
 		' Paths starting with a backslash, such as UNC shares, skip the folder cleanup.
 		If Mid(FP, 1, 1) <> "\" Then
 			Dim DirInfo As DirectoryInfo = New FileInfo(FP).Directory
