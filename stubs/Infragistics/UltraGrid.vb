@@ -40,6 +40,19 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
 
         ''' <summary>
+        ''' A new binding starts with nothing selected.
+        ''' </summary>
+        Public Shadows Property DataSource As Object
+            Get
+                Return MyBase.DataSource
+            End Get
+            Set(ByVal value As Object)
+                MyBase.DataSource = value
+                ClearSelection()
+            End Set
+        End Property
+
+        ''' <summary>
         ''' The list the DataSource stands for: a DataView, or a DataTable's default view.
         ''' </summary>
         Friend ReadOnly Property List As IList
@@ -68,6 +81,18 @@ Namespace Infragistics.Win.UltraWinGrid
             If UpdateLevel = 0 Then OnSelectionChanged(EventArgs.Empty)
         End Sub
 
+        ''' <summary>
+        ''' Ctrl+click adds a row to the selection or takes it out (Mono's DataGridView clears it).
+        ''' </summary>
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            Dim Hit As HitTestInfo = HitTest(e.X, e.Y)
+            If ModifierKeys = Keys.Control AndAlso Hit.RowIndex >= 0 Then
+                MyBase.Rows(Hit.RowIndex).Selected = Not MyBase.Rows(Hit.RowIndex).Selected
+            Else
+                MyBase.OnMouseDown(e)
+            End If
+        End Sub
+
         Protected Overrides Sub OnSelectionChanged(ByVal e As EventArgs)
             MyBase.OnSelectionChanged(e)
             If UpdateLevel > 0 Then Exit Sub
@@ -76,14 +101,13 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
 
         ''' <summary>
-        ''' A new binding starts with nothing selected and with the columns as the code set them.
+        ''' A new binding keeps the columns as the code set them.
         ''' </summary>
         Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
             MyBase.OnDataBindingComplete(e)
             For Each Column As UltraGridColumn In Rows.Band.ByKey.Values
                 Column.Apply()
             Next
-            ClearSelection()
         End Sub
 
         ''' <summary>
@@ -234,6 +258,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Sub Apply()
             If Not Grid.Columns.Contains(Key) Then Exit Sub
             Grid.Columns(Key).Visible = Not HiddenValue
+            Grid.PerformLayout()
             If Header.Caption IsNot Nothing Then Grid.Columns(Key).HeaderText = Header.Caption
         End Sub
     End Class
