@@ -40,15 +40,19 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
 
         ''' <summary>
-        ''' A new binding starts with nothing selected.
+        ''' A new binding keeps selected the rows it still lists, and selects nothing else.
         ''' </summary>
         Public Shadows Property DataSource As Object
             Get
                 Return MyBase.DataSource
             End Get
             Set(ByVal value As Object)
+                Dim Picked As List(Of DataRow) = Selected.Rows.Items
                 MyBase.DataSource = value
                 ClearSelection()
+                For Each Row As DataGridViewRow In MyBase.Rows
+                    If Picked.Contains(CType(Row.DataBoundItem, DataRowView).Row) Then Row.Selected = True
+                Next
             End Set
         End Property
 
