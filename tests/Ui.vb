@@ -82,15 +82,23 @@ Friend Module Ui
         For Each Open As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not Open.Modal OrElse Not Open.Visible OrElse Handling.Contains(Open) Then Continue For
             Handling.Add(Open)
-            Try
-                If OnDialog IsNot Nothing AndAlso OnDialog(Open) Then Continue For
-                Dim Text As FieldInfo = Open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                If Text IsNot Nothing Then Messages.Add(CStr(Text.GetValue(Open)))
-                If Not Click(Open, Answer) Then Open.Close()
-            Finally
-                Handling.Remove(Open)
-            End Try
+            Open.BeginInvoke(New Action(Sub() Handle(Open)))
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Runs from the message queue, not inside the timer's tick, so that a dialog this opens is
+    ''' answered too.
+    ''' </summary>
+    Private Sub Handle(ByVal Open As Form)
+        Try
+            If OnDialog IsNot Nothing AndAlso OnDialog(Open) Then Exit Sub
+            Dim Text As FieldInfo = Open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            If Text IsNot Nothing Then Messages.Add(CStr(Text.GetValue(Open)))
+            If Not Click(Open, Answer) Then Open.Close()
+        Finally
+            Handling.Remove(Open)
+        End Try
     End Sub
 
     ''' <summary>
