@@ -1,7 +1,6 @@
 ' Stand-in for Infragistics.Win.UltraWinGrid: a small replacement written for this program, built
 ' on Windows Forms' DataGridView and holding only what its forms use.
 Imports System.Collections.Generic
-Imports System.ComponentModel
 Imports System.Linq
 
 Namespace Infragistics.Win.UltraWinGrid
