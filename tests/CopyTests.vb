@@ -24,10 +24,10 @@ Public Class CopyTests
     End Sub
 
     <Theory>
-    <InlineData("cmdSendSelRight", "a,b", "a,c,d")>
-    <InlineData("cmdSendSelLeft", "a,b,c", "c,d")>
-    <InlineData("cmdSynchSel", "a,b,c", "a,c,d")>
-    Public Sub SelectedCopyButtonsCopyOnlyTheSelectedRows(ByVal Button As String, ByVal Files1 As String, ByVal Files2 As String)
+    <InlineData("cmdSendSelRight", "a,b", "a,c,d", "Selected: 0", "Selected: 1 c")>
+    <InlineData("cmdSendSelLeft", "a,b,c", "c,d", "Selected: 1 a", "Selected: 0")>
+    <InlineData("cmdSynchSel", "a,b,c", "a,c,d", "Selected: 0", "Selected: 0")>
+    Public Sub SelectedCopyButtonsCopyOnlyTheSelectedRows(ByVal Button As String, ByVal Files1 As String, ByVal Files2 As String, ByVal Left1 As String, ByVal Left2 As String)
         Ui.Run(Sub()
                    Dim Main As FormMain = Analyzed(Sub(Folder1, Folder2)
                                                        MakeFile(Folder1, "a", 1, Old)
@@ -39,6 +39,7 @@ Public Class CopyTests
                    SelectRows(Main.lst2, "c")
                    Main.tsCenter.Items(Button).PerformClick()
                    Assert.Equal({Files1, Files2}, {Files(Main.lblPath1.Text), Files(Main.lblPath2.Text)})
+                   Assert.Equal({Left1, Left2}, {(Main.lblSelected1.Text & " " & Highlighted(Main.lst1)).Trim(), (Main.lblSelected2.Text & " " & Highlighted(Main.lst2)).Trim()})
                End Sub)
     End Sub
 
@@ -103,6 +104,7 @@ Public Class CopyTests
                    Assert.Equal("sub2/z.txt,top.txt", Files(Main.lblPath1.Text))
                    Assert.False(Directory.Exists(Main.lblPath1.Text & "sub"))
                    Assert.Equal({"sub2/z.txt", "top.txt"}, Listed(Main.lst1))
+                   Assert.Equal({"Selected: 0", ""}, {Main.lblSelected1.Text, Highlighted(Main.lst1)})
                End Sub)
     End Sub
 
@@ -134,6 +136,7 @@ Public Class CopyTests
                    SelectRows(Main.lst1, "a")
                    Main.cmdRemove1.PerformClick()
                    Assert.Equal({"Remove the selected files from the list?"}, Messages)
+                   Assert.Equal({"Selected: 0", ""}, {Main.lblSelected1.Text, Highlighted(Main.lst1)})
                    Main.vmNewFiles.PerformClick()
                    Assert.Equal({"b"}, Listed(Main.lst1))
                    Assert.Equal("a,b", Files(Main.lblPath1.Text))

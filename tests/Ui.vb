@@ -174,13 +174,23 @@ Friend Module Ui
     End Function
 
     ''' <summary>
-    ''' Selects the grid's rows with these names, as clicks with Ctrl held would.
+    ''' Selects the grid's rows with these names, as mouse clicks would: the first one a plain click
+    ''' that makes it the current row, the others clicks with Ctrl held.
     ''' </summary>
     Friend Sub SelectRows(ByVal Grid As Infragistics.Win.UltraWinGrid.UltraGrid, ByVal ParamArray Names() As String)
         For Each Row As DataGridViewRow In CType(Grid, DataGridView).Rows
-            If Names.Contains(Grid.Rows(Row.Index).Cells("Name").Text) Then Row.Selected = True
+            If Not Names.Contains(Grid.Rows(Row.Index).Cells("Name").Text) Then Continue For
+            If Grid.SelectedRows.Count = 0 Then Grid.CurrentCell = Row.Cells("Name")
+            Row.Selected = True
         Next
     End Sub
+
+    ''' <summary>
+    ''' The names of the rows a grid shows selected, in order.
+    ''' </summary>
+    Friend Function Highlighted(ByVal Grid As Infragistics.Win.UltraWinGrid.UltraGrid) As String
+        Return String.Join(",", CType(Grid, DataGridView).Rows.Cast(Of DataGridViewRow).Where(Function(Row) Row.Selected).Select(Function(Row) Grid.Rows(Row.Index).Cells("Name").Text))
+    End Function
 
     ''' <summary>
     ''' The web-service stand-in for this test, answering from a products file of its own on a port

@@ -1,7 +1,6 @@
 ' Stand-in for Infragistics.Win.UltraWinGrid: a small replacement written for this program, built
 ' on Windows Forms' DataGridView and holding only what its forms use.
 Imports System.Collections.Generic
-Imports System.Linq
 
 Namespace Infragistics.Win.UltraWinGrid
 
@@ -48,12 +47,19 @@ Namespace Infragistics.Win.UltraWinGrid
             Set(ByVal value As Object)
                 Dim Picked As List(Of DataRow) = Selected.Rows.Items
                 MyBase.DataSource = value
-                ClearSelection()
-                For Each Row As DataGridViewRow In MyBase.Rows
-                    If Picked.Contains(CType(Row.DataBoundItem, DataRowView).Row) Then Row.Selected = True
-                Next
+                SelectPicked(Picked)
             End Set
         End Property
+
+        ''' <summary>
+        ''' Selects the picked rows the list still holds, and nothing else.
+        ''' </summary>
+        Private Sub SelectPicked(ByVal Picked As List(Of DataRow))
+            ClearSelection()
+            For Each Row As DataGridViewRow In MyBase.Rows
+                If Picked.Contains(CType(Row.DataBoundItem, DataRowView).Row) Then Row.Selected = True
+            Next
+        End Sub
 
         ''' <summary>
         ''' The list the DataSource stands for: a DataView, or a DataTable's default view.
@@ -78,7 +84,11 @@ Namespace Infragistics.Win.UltraWinGrid
             SuspendLayout()
         End Sub
 
+        ''' <summary>
+        ''' When picked rows have left the list, the grid selects no other row in their place.
+        ''' </summary>
         Public Sub EndUpdate()
+            If UpdateLevel = 1 Then SelectPicked(Selected.Rows.Items)
             UpdateLevel -= 1
             ResumeLayout()
             If UpdateLevel = 0 Then OnSelectionChanged(EventArgs.Empty)
@@ -99,7 +109,10 @@ Namespace Infragistics.Win.UltraWinGrid
         Protected Overrides Sub OnSelectionChanged(ByVal e As EventArgs)
             MyBase.OnSelectionChanged(e)
             If UpdateLevel > 0 Then Exit Sub
-            Selected.Rows.Items = (From R As DataGridViewRow In SelectedRows Order By R.Index Select CType(R.DataBoundItem, DataRowView).Row).ToList()
+            Selected.Rows.Items = New List(Of DataRow)
+            For Each Row As DataGridViewRow In MyBase.Rows
+                If Row.Selected Then Selected.Rows.Items.Add(CType(Row.DataBoundItem, DataRowView).Row)
+            Next
             RaiseEvent AfterSelectChange(Me, New AfterSelectChangeEventArgs)
         End Sub
 
