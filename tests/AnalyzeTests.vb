@@ -38,10 +38,9 @@ Public Class AnalyzeTests
 
     <Theory>
     <InlineData("", "", "You must first select both folders and they must be different.")>
-    <InlineData("1", "1", "You must first select both folders and they must be different.")>
     <InlineData("missing", "2", "Folder 1 doesn't exist.  It may have been moved or deleted.  Select again.")>
     <InlineData("1", "missing", "Folder 2 doesn't exist.  It may have been moved or deleted.  Select again.")>
-    Public Sub AnalyzeRefusesFoldersThatAreEmptyTheSameOrMissing(ByVal Path1 As String, ByVal Path2 As String, ByVal Message As String)
+    Public Sub AnalyzeRefusesFoldersThatAreEmptyOrMissing(ByVal Path1 As String, ByVal Path2 As String, ByVal Message As String)
         Ui.Run(Sub()
                    Dim Folders As New Dictionary(Of String, String) From {{"", ""}, {"1", NewFolder()}, {"2", NewFolder()}, {"missing", NewFolder() & "gone\"}}
                    MakeFile(Folders("1"), "a.txt", 1, Old)

@@ -39,7 +39,7 @@ Public Class CopyTests
                    SelectRows(Main.lst2, "c")
                    Main.tsCenter.Items(Button).PerformClick()
                    Assert.Equal({Files1, Files2}, {Files(Main.lblPath1.Text), Files(Main.lblPath2.Text)})
-                   Assert.Equal({Left1, Left2}, {(Main.lblSelected1.Text & " " & Highlighted(Main.lst1)).Trim(), (Main.lblSelected2.Text & " " & Highlighted(Main.lst2)).Trim()})
+                   Assert.Equal({Left1, Left2}, {Selection(Main.lblSelected1, Main.lst1), Selection(Main.lblSelected2, Main.lst2)})
                End Sub)
     End Sub
 
@@ -104,7 +104,7 @@ Public Class CopyTests
                    Assert.Equal("sub2/z.txt,top.txt", Files(Main.lblPath1.Text))
                    Assert.False(Directory.Exists(Main.lblPath1.Text & "sub"))
                    Assert.Equal({"sub2/z.txt", "top.txt"}, Listed(Main.lst1))
-                   Assert.Equal({"Selected: 0", ""}, {Main.lblSelected1.Text, Highlighted(Main.lst1)})
+                   Assert.Equal("Selected: 0", Selection(Main.lblSelected1, Main.lst1))
                End Sub)
     End Sub
 
@@ -136,7 +136,7 @@ Public Class CopyTests
                    SelectRows(Main.lst1, "a")
                    Main.cmdRemove1.PerformClick()
                    Assert.Equal({"Remove the selected files from the list?"}, Messages)
-                   Assert.Equal({"Selected: 0", ""}, {Main.lblSelected1.Text, Highlighted(Main.lst1)})
+                   Assert.Equal("Selected: 0", Selection(Main.lblSelected1, Main.lst1))
                    Main.vmNewFiles.PerformClick()
                    Assert.Equal({"b"}, Listed(Main.lst1))
                    Assert.Equal("a,b", Files(Main.lblPath1.Text))

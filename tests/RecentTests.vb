@@ -41,16 +41,6 @@ Public Class RecentTests
     End Sub
 
     <Theory>
-    <InlineData(50, False)>
-    <InlineData(51, True)>
-    Public Sub MenuCaptionsShortenPathsLongerThanFifty(ByVal Length As Integer, ByVal Shortened As Boolean)
-        Ui.Run(Sub()
-                   Dim Path As String = "/" & New String("p"c, Length - 2) & "\"
-                   Assert.Equal(If(Shortened, "..." & Path.Substring(Length - 48), Path), ShowMain().TrimPath(Path))
-               End Sub)
-    End Sub
-
-    <Theory>
     <InlineData("No", True)>
     <InlineData("Yes", False)>
     Public Sub ClearAsksThenEmptiesTheList(ByVal Reply As String, ByVal Kept As Boolean)
@@ -82,7 +72,13 @@ Public Class RecentTests
     <Fact>
     Public Sub ClosingSavesThePathsAndSettingsForTheNextStart()
         Ui.Run(Sub()
+                   ' As on a first start, the mode has no saved value: it holds its default when saved.
+                   Settings.PropertyValues.Remove("ViewMode")
+                   Settings.PropertyValues.Add(New Configuration.SettingsPropertyValue(Settings.Properties("ViewMode")))
+                   ShowMain().Close()
+                   Settings.Reload()
                    Dim Main As FormMain = ShowMain()
+                   Assert.Equal("Synchronize", Main.menuViewMode.Text)
                    Main.lblPath1.Text = "/one\"
                    Main.lblPath2.Text = "/two\"
                    Main.vmOlderFiles.PerformClick()

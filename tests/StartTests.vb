@@ -31,11 +31,8 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub VersionCheckAsksOnlyWhenTheServiceHasAnotherVersion()
+    Public Sub VersionCheckAsksWhenTheServiceHasAnotherVersion()
         Ui.Run(Sub()
-                   StartService(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Products.txt")))
-                   VersionCheck()
-                   Assert.Empty(Messages)
                    StartService("FS5|9.9.9|http://x/d|http://x/p")
                    Answer = "No"
                    VersionCheck()

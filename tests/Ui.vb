@@ -162,10 +162,6 @@ Friend Module Ui
         File.SetLastWriteTime(FullName, Written)
     End Sub
 
-    Friend Function Exists(ByVal Folder As String, ByVal Name As String) As Boolean
-        Return File.Exists(Path.Combine(Folder.TrimEnd("\"c), Name))
-    End Function
-
     ''' <summary>
     ''' The names a grid lists, in order.
     ''' </summary>
@@ -186,10 +182,13 @@ Friend Module Ui
     End Sub
 
     ''' <summary>
-    ''' The names of the rows a grid shows selected, in order.
+    ''' A folder bar's count, then the name of each row its grid shows selected.
     ''' </summary>
-    Friend Function Highlighted(ByVal Grid As Infragistics.Win.UltraWinGrid.UltraGrid) As String
-        Return String.Join(",", CType(Grid, DataGridView).Rows.Cast(Of DataGridViewRow).Where(Function(Row) Row.Selected).Select(Function(Row) Grid.Rows(Row.Index).Cells("Name").Text))
+    Friend Function Selection(ByVal Bar As ToolStripLabel, ByVal Grid As Infragistics.Win.UltraWinGrid.UltraGrid) As String
+        Selection = Bar.Text
+        For Each Row As DataGridViewRow In CType(Grid, DataGridView).SelectedRows
+            Selection &= " " & Grid.Rows(Row.Index).Cells("Name").Text
+        Next
     End Function
 
     ''' <summary>

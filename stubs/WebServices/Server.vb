@@ -13,13 +13,11 @@ Public Module Server
     Private ReadOnly Ws As XNamespace = "http://www.Calletix.com/webservices"
 
     ''' <summary>
-    ''' WebServices.exe [prefix [products file]]; the prefix defaults to http://localhost:18080/.
+    ''' Answers on http://localhost:18080/ from the Products.txt beside it.
     ''' </summary>
-    Public Sub Main(ByVal Args() As String)
-        Dim Prefix As String = If(Args.Length > 0, Args(0), "http://localhost:18080/")
-        Dim Products As String = If(Args.Length > 1, Args(1), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Products.txt"))
-        Start(Prefix, Products)
-        Console.WriteLine("Web-service stand-in listening on " & Prefix)
+    Public Sub Main()
+        Start("http://localhost:18080/", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Products.txt"))
+        Console.WriteLine("Web-service stand-in listening on http://localhost:18080/")
         Thread.Sleep(Timeout.Infinite)
     End Sub
 
@@ -92,8 +90,6 @@ Public Module Server
                 Return Refusal(Request.<ws:KeyName>.Value, Request.<ws:ProductID>.Value)
             Case "KeyCheckV3"
                 Return Now.AddDays(-1).ToBinary()
-            Case "LS_IsLicenseNameValid"
-                Return False
         End Select
         Throw New NotSupportedException("Operation '" & Request.Name.LocalName & "' is not served by this stand-in")
     End Function
