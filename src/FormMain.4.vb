@@ -48,11 +48,17 @@ Partial Public Class FormMain
 			lbl2.Text = dirl.FullName
 			ProgressBar1.Value = 0
 			Application.DoEvents()
+			' A folder the user may not read is skipped with nothing listed.
+			Dim Entries As FileSystemInfo() = New FileSystemInfo() {}
+			Try
+				Entries = dirl.GetFileSystemInfos
+			Catch ex As UnauthorizedAccessException
+			End Try
 			' The maximum counts folders as well as files, but Count only grows for files, so
 			' Value never goes past it.
-			ProgressBar1.Maximum = dirl.GetFileSystemInfos.Length
+			ProgressBar1.Maximum = Entries.Length
 			Count = 0
-			For Each subs In dirl.GetFileSystemInfos
+			For Each subs In Entries
 				' Hidden subfolders are skipped but system subfolders are not. Files are skipped
 				' if they are hidden or system.
 				If TypeOf (subs) Is DirectoryInfo And My.Settings.SubFolders Then
@@ -92,9 +98,14 @@ Partial Public Class FormMain
 			lbl2.Text = dirl2.FullName
 			ProgressBar1.Value = 0
 			Application.DoEvents()
-			ProgressBar1.Maximum = dirl2.GetFileSystemInfos.Length
+			Dim Entries2 As FileSystemInfo() = New FileSystemInfo() {}
+			Try
+				Entries2 = dirl2.GetFileSystemInfos
+			Catch ex As UnauthorizedAccessException
+			End Try
+			ProgressBar1.Maximum = Entries2.Length
 			Count = 0
-			For Each subs2 In dirl2.GetFileSystemInfos
+			For Each subs2 In Entries2
 				If TypeOf (subs2) Is DirectoryInfo And My.Settings.SubFolders Then
 					If (subs2.Attributes And FileAttributes.Hidden) = 0 Then
 						DirList2.Add(subs2)
@@ -368,14 +379,15 @@ JustOut:
 					CopyFrom = Folder1 & LB.Rows(Index).Cells("Name").Text
 					FR = dtFiles.Rows.Find(LB.Rows(Index).Cells("Name").Text)
 				End If
-				' Both flags are set and side 2's date and size are copied into side 1, so the row
-				' counts as an exact match. It then leaves every filter that needs a difference
-				' and is counted by CalcExactMatches.
-				CopyWithPath(CopyFrom, CopyTo)
-				FR.Exist1 = True
-				FR.Exist2 = True
-				FR.Date1 = FR.Date2
-				FR.Size1 = FR.Size2
+				' Once the copy is made, both flags are set and side 2's date and size are copied
+				' into side 1, so the row counts as an exact match. It then leaves every filter that
+				' needs a difference and is counted by CalcExactMatches.
+				If CopyWithPath(CopyFrom, CopyTo) Then
+					FR.Exist1 = True
+					FR.Exist2 = True
+					FR.Date1 = FR.Date2
+					FR.Size1 = FR.Size2
+				End If
 				Application.DoEvents()
 				If Cancelled Then Exit Do
 				Index -= 1
@@ -529,10 +541,11 @@ JustOut:
 	End Sub
 	''' <summary>
 	''' Directory.CreateDirectory builds every missing level of the destination path. The old target
-	''' is deleted and then overwritten. Exceptions from each step are discarded, so the calling
-	''' loop keeps going.
+	''' is deleted, once the source opens for reading, and then overwritten. Exceptions from each
+	''' step are discarded, so the calling loop keeps going; the result tells whether the copy was
+	''' made.
 	''' </summary>
-	Private Sub CopyWithPath(ByVal Source As String, ByVal Dest As String)
+	Private Function CopyWithPath(ByVal Source As String, ByVal Dest As String) As Boolean
 		Dim NewDir As String = ""
 		NewDir = New FileInfo(Dest).DirectoryName
 		If Not Directory.Exists(NewDir) Then
@@ -542,14 +555,17 @@ JustOut:
 			End Try
 		End If
 		Try
+			File.OpenRead(Source).Close()
 			File.Delete(Dest)
 		Catch ex As Exception
 		End Try
 		Try
 			File.Copy(Source, Dest, True)
 		Catch ex As Exception
+			Return False
 		End Try
-	End Sub
+		Return True
+	End Function
 	''' <summary>
 	''' Shows the message only when the table has rows and every row is either an exact match or
 	''' absent from both folders. For example, 4 exact rows plus 1 row deleted on both sides gives

@@ -101,14 +101,21 @@ Public Class FormRemoteShare
             ProgressBarTransfer.Value = 0
             Application.DoEvents()
 
+            ' A folder the user may not read is skipped with nothing listed.
+            Dim Entries As FileSystemInfo() = New FileSystemInfo() {}
+            Try
+                Entries = dI.GetFileSystemInfos()
+            Catch ex As UnauthorizedAccessException
+            End Try
+
             ' The maximum counts every entry, subfolders included, while only files advance the
             ' bar.
-            ProgressBarTransfer.Maximum = dI.GetFileSystemInfos.Length
+            ProgressBarTransfer.Maximum = Entries.Length
 
             'FileCounter is used to control the progres bar
             FileCount = 0
 
-            For Each fsi In dI.GetFileSystemInfos()
+            For Each fsi In Entries
 
                 ' A subfolder is queued only when the SubFolders setting is on and the subfolder
                 ' is not hidden.
@@ -153,9 +160,8 @@ Public Class FormRemoteShare
 
         AddLine(vbCrLf)
         AddLine("=========================================================")
-        ' FileCount is reset for each folder, so this figure is the count for the last folder
-        ' read.
-        AddLine("File list complete.   " & FileCount.ToString & " total files")
+        ' The total is the number of files listed from every folder read.
+        AddLine("File list complete.   " & dtFiles.Rows.Count.ToString & " total files")
         AddLine("=========================================================" & vbCrLf)
 
         ' Overwrites any earlier list in the temp folder beside the executable.

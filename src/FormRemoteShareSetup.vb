@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Loads the saved subfolder choice, share name and password into the dialog, and on Share copies
 ''' them back into My.Settings and passes the share name to FormMain. Cancelled is reset on load and
-''' set to True by Cancel, Escape or a blank password.
+''' on Share, and set to True by Cancel, Escape or a blank password.
 ''' </summary>
 Public Class FormRemoteShareSetup
 
@@ -23,6 +23,7 @@ Public Class FormRemoteShareSetup
             MsgBox("Password is not optional")
             Cancelled = True
         Else
+            Cancelled = False
             My.Settings.SubFolders = CBsubfolders.Checked
             My.Settings.ShareName = TextBoxShareName.Text
             My.Settings.SharePassword = TextBoxPassword.Text

@@ -7,6 +7,7 @@ Friend Module modRemoteServices
 
         Friend Sub UploadFile(ByVal Path As String, ByVal Type As String)
             Dim F As IO.FileStream = IO.File.OpenRead(Path)
+            F.Close()
 
         End Sub
 

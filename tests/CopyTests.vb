@@ -23,6 +23,23 @@ Public Class CopyTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub CopyKeepsTheDestinationAndItsRowWhenTheSourceCannotBeRead()
+        Ui.Run(Sub()
+                   Dim Main As FormMain = Analyzed(Sub(Folder1, Folder2)
+                                                       MakeFile(Folder1, "a", 2, Old.AddHours(1))
+                                                       MakeFile(Folder2, "a", 1, Old)
+                                                   End Sub)
+                   Using Lock As New FileStream(Main.lblPath1.Text & "a", FileMode.Open, FileAccess.Read, FileShare.None)
+                       Main.cmdSendRight.PerformClick()
+                   End Using
+                   Assert.Equal(1, New FileInfo(Main.lblPath2.Text & "a").Length)
+                   Assert.Equal({"a"}, Listed(Main.lst1))
+                   Assert.Equal("0", Main.lblTotalMatches.Text)
+                   Assert.Empty(Messages)
+               End Sub)
+    End Sub
+
     <Theory>
     <InlineData("cmdSendSelRight", "a,b", "a,c,d", "Selected: 0", "Selected: 1 c")>
     <InlineData("cmdSendSelLeft", "a,b,c", "c,d", "Selected: 1 a", "Selected: 0")>
