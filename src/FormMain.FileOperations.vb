@@ -120,17 +120,17 @@ Partial Public Class FormMain
 							FR.Exist2 = True
 							FR.Date2 = subs2.LastWriteTime
 							FR.Size2 = FileSystem.FileLen(subs2.FullName)
-							' Write times less than 3 seconds apart count as equal. TS.Ticks is in
-							' 100 ns units, so dividing by 10,000,000 gives seconds. For 12:00:01
-							' and 12:00:03 the result is 2, which is below 3, so Date1 takes
-							' Date2's value and the dates no longer differ in any filter.
+							' Write times less than 3 seconds apart count as equal. TS.Ticks divided
+							' by TimeSpan.TicksPerSecond gives seconds. For 12:00:01 and 12:00:03
+							' the result is 2, which is below 3, so Date1 takes Date2's value and
+							' the dates no longer differ in any filter.
 							If FR.Date1 <> FR.Date2 Then
 								If FR.Date1 > FR.Date2 Then
 									TS = FR.Date1.Subtract(FR.Date2)
 								Else
 									TS = FR.Date2.Subtract(FR.Date1)
 								End If
-								If TS.Ticks / 10000000 < 3 Then
+								If TS.Ticks / TimeSpan.TicksPerSecond < 3 Then
 									FR.Date1 = FR.Date2
 								End If
 							End If
@@ -546,8 +546,7 @@ JustOut:
 	''' made.
 	''' </summary>
 	Private Function CopyWithPath(ByVal Source As String, ByVal Dest As String) As Boolean
-		Dim NewDir As String = ""
-		NewDir = New FileInfo(Dest).DirectoryName
+		Dim NewDir As String = New FileInfo(Dest).DirectoryName
 		If Not Directory.Exists(NewDir) Then
 			Try
 				Directory.CreateDirectory(NewDir)

@@ -29,7 +29,7 @@ Class MyToolStripRenderer
 
     Protected Overrides Sub OnRenderMenuItemBackground(ByVal e As ToolStripItemRenderEventArgs)
         If e.Item IsNot Nothing Then
-            Dim bounds As Object = New Rectangle(Point.Empty, e.Item.Size)
+            Dim bounds As Rectangle = New Rectangle(Point.Empty, e.Item.Size)
             If e.Item.Selected Or (TypeOf e.Item Is ToolStripMenuItem AndAlso DirectCast(e.Item, ToolStripMenuItem).DropDown.Visible) Then
                 Using backBrush = New SolidBrush(_selectedBackColor)
                     e.Graphics.FillRectangle(backBrush, bounds)

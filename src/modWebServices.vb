@@ -84,7 +84,7 @@ Friend Module modWebServices
             Dim VI As New com.calletix.VersionInfo(), oWSLocal As New com.calletix.WebServices
             oWSLocal.Timeout = 2000
             Try
-                VI = oWSLocal.VersionCheck("FS5")
+                VI = oWSLocal.VersionCheck(ProductID)
             Catch ex As Exception
                 'Timed out
                 Exit Sub
